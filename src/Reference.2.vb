@@ -1165,6 +1165,9 @@ Public Class GrupoAdmin
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ObtenerDatosUsuarioCompletedEventHandler(ByVal sender As Object, ByVal e As ObtenerDatosUsuarioCompletedEventArgs)
+
 ''' <summary>
 ''' Completion data for the ObtenerDatosUsuario call. The reply values arrive in one Object
 ''' array, and each property reads a fixed position in it.
@@ -1203,6 +1206,9 @@ Public Class ObtenerDatosUsuarioCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ListaGruposArbolCompletedEventHandler(ByVal sender As Object, ByVal e As ListaGruposArbolCompletedEventArgs)
+
 ''' <summary>
 ''' Completion data for ListaGruposArbol. Its only value is a DataTable at position 0.
 ''' </summary>
@@ -1228,6 +1234,9 @@ Public Class ListaGruposArbolCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ActualizaYMueve_GrupoAdminCompletedEventHandler(ByVal sender As Object, ByVal e As ActualizaYMueve_GrupoAdminCompletedEventArgs)
 
 ''' <summary>
 ''' Completion data for ActualizaYMueve_GrupoAdmin. Position 0 is the Integer result, 1 the
@@ -1286,6 +1295,9 @@ Public Class ActualizaYMueve_GrupoAdminCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ABC_GrupoAdminCompletedEventHandler(ByVal sender As Object, ByVal e As ABC_GrupoAdminCompletedEventArgs)
+
 ''' <summary>
 ''' Completion data for ABC_GrupoAdmin. It uses the same four-position layout as
 ''' ActualizaYMueve_GrupoAdmin.
@@ -1333,6 +1345,9 @@ Public Class ABC_GrupoAdminCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub Mueve_GrupoAdminCompletedEventHandler(ByVal sender As Object, ByVal e As Mueve_GrupoAdminCompletedEventArgs)
+
 ''' <summary>
 ''' Completion data for Mueve_GrupoAdmin. It uses the same four-position layout as the other
 ''' group calls.
@@ -1379,6 +1394,9 @@ Public Class Mueve_GrupoAdminCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub HSMColPermisosUsrCompletedEventHandler(ByVal sender As Object, ByVal e As HSMColPermisosUsrCompletedEventArgs)
+
 ''' <summary>
 ''' Completion data for HSMColPermisosUsr. Position 0 is an Integer array, 1 the ticket and 2
 ''' the Respuesta.
@@ -1421,6 +1439,9 @@ Public Class HSMColPermisosUsrCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub HSMValidaPermisoUsrCompletedEventHandler(ByVal sender As Object, ByVal e As HSMValidaPermisoUsrCompletedEventArgs)
+
 ''' <summary>
 ''' Completion data for HSMValidaPermisoUsr. Position 0 is a Boolean, 1 the ticket and 2 the
 ''' Respuesta.
@@ -1462,6 +1483,9 @@ Public Class HSMValidaPermisoUsrCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColPerfilesCompletedEventHandler(ByVal sender As Object, ByVal e As ColPerfilesCompletedEventArgs)
+
 ''' <summary>
 ''' Completion data for ColPerfiles. Position 0 is a DataSet, 1 the ticket and 2 the Respuesta.
 ''' </summary>
@@ -1502,6 +1526,9 @@ Public Class ColPerfilesCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColUsuariosPerfilCompletedEventHandler(ByVal sender As Object, ByVal e As ColUsuariosPerfilCompletedEventArgs)
+
 ''' <summary>
 ''' Completion data for ColUsuariosPerfil. It uses the same DataSet, ticket and Respuesta layout
 ''' as ColPerfiles.
@@ -1541,6 +1568,9 @@ Public Class ColUsuariosPerfilCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColProyectosPerfilCompletedEventHandler(ByVal sender As Object, ByVal e As ColProyectosPerfilCompletedEventArgs)
+
 ''' <summary>
 ''' Completion data for ColProyectosPerfil. It uses the same three-position layout.
 ''' </summary>
@@ -1578,6 +1608,9 @@ Public Class ColProyectosPerfilCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColPermisosPerfilCompletedEventHandler(ByVal sender As Object, ByVal e As ColPermisosPerfilCompletedEventArgs)
 
 ''' <summary>
 ''' Completion data for ColPermisosPerfil. It uses the same three-position layout.
@@ -1617,6 +1650,9 @@ Public Class ColPermisosPerfilCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColTodoslosPerfilesCompletedEventHandler(ByVal sender As Object, ByVal e As ColTodoslosPerfilesCompletedEventArgs)
+
 ''' <summary>
 ''' Completion data for ColTodoslosPerfiles. It uses the same three-position layout.
 ''' </summary>
@@ -1655,6 +1691,9 @@ Public Class ColTodoslosPerfilesCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub RegistraIntentoAccesoCompletedEventHandler(ByVal sender As Object, ByVal e As RegistraIntentoAccesoCompletedEventArgs)
+
 ''' <summary>
 ''' Completion data for RegistraIntentoAcceso. Here the Respuesta is the return value itself at
 ''' position 0, and the ticket is at 1. There is no separate pRespuesta.
@@ -1688,6 +1727,9 @@ Public Class RegistraIntentoAccesoCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ObtenerHistAccesoUsrxEventoCompletedEventHandler(ByVal sender As Object, ByVal e As ObtenerHistAccesoUsrxEventoCompletedEventArgs)
 
 ''' <summary>
 ''' Completion data for ObtenerHistAccesoUsrxEvento. Position 0 is the history DataSet, 1 the

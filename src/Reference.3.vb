@@ -9,6 +9,9 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColEventosCompletedEventHandler(ByVal sender As Object, ByVal e As ColEventosCompletedEventArgs)
+
 ''' <summary>
 ''' Outcome of the asynchronous ColEventos call. Each property reads a fixed slot of the results
 ''' array: the DataSet at 0, the ticket at 1 and the reply status at 2. That order must match
@@ -70,6 +73,9 @@ Public Class ColEventosCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColEventosResCompletedEventHandler(ByVal sender As Object, ByVal e As ColEventosResCompletedEventArgs)
+
 ''' <summary>
 ''' Same three-slot layout as ColEventos: DataSet, ticket and reply status at 0, 1 and 2.
 ''' </summary>
@@ -108,6 +114,9 @@ Public Class ColEventosResCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub RegistraEventosCompletedEventHandler(ByVal sender As Object, ByVal e As RegistraEventosCompletedEventArgs)
+
 ''' <summary>
 ''' Here the reply status is itself the return value in slot 0, with the ticket in slot 1. There
 ''' is no pRespuesta property, so Result is where the status is read.
@@ -144,6 +153,9 @@ Public Class RegistraEventosCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ObtenerMenuCompletedEventHandler(ByVal sender As Object, ByVal e As ObtenerMenuCompletedEventArgs)
+
 ''' <summary>
 ''' One slot only, holding the DataSet. No ticket or status comes back, so the only failure
 ''' signals are Error and Cancelled, raised through RaiseExceptionIfNecessary.
@@ -169,6 +181,9 @@ Public Class ObtenerMenuCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ObtenerSubMenuCompletedEventHandler(ByVal sender As Object, ByVal e As ObtenerSubMenuCompletedEventArgs)
+
 ''' <summary>
 ''' One slot only, holding the DataSet, with no ticket or reply status, as in ObtenerMenu.
 ''' </summary>
@@ -192,6 +207,9 @@ Public Class ObtenerSubMenuCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ObtenerTemplateCompletedEventHandler(ByVal sender As Object, ByVal e As ObtenerTemplateCompletedEventArgs)
 
 ''' <summary>
 ''' One slot only, holding the DataSet. Failures show only through Error or Cancelled.
@@ -217,6 +235,9 @@ Public Class ObtenerTemplateCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ObtenerElementosComboEstCompletedEventHandler(ByVal sender As Object, ByVal e As ObtenerElementosComboEstCompletedEventArgs)
+
 ''' <summary>
 ''' One slot only, holding the DataSet, with no ticket or status.
 ''' </summary>
@@ -240,6 +261,9 @@ Public Class ObtenerElementosComboEstCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ObtenerElementosComboDinCompletedEventHandler(ByVal sender As Object, ByVal e As ObtenerElementosComboDinCompletedEventArgs)
 
 ''' <summary>
 ''' One slot only, holding the DataSet, with no ticket or status.
@@ -265,6 +289,9 @@ Public Class ObtenerElementosComboDinCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub EjecutaSPCondicionalCompletedEventHandler(ByVal sender As Object, ByVal e As EjecutaSPCondicionalCompletedEventArgs)
+
 ''' <summary>
 ''' One slot only, holding the DataSet, with no ticket or status.
 ''' </summary>
@@ -288,6 +315,9 @@ Public Class EjecutaSPCondicionalCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColProyectosMegaCompletedEventHandler(ByVal sender As Object, ByVal e As ColProyectosMegaCompletedEventArgs)
 
 ''' <summary>
 ''' Two slots: the DataSet, then the reply status. With no ticket, pRespuesta sits at 1, not at
@@ -322,6 +352,9 @@ Public Class ColProyectosMegaCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColProyectosMega1CompletedEventHandler(ByVal sender As Object, ByVal e As ColProyectosMega1CompletedEventArgs)
 
 ''' <summary>
 ''' Three slots like ColEventos, but the ticket property is named ticket instead of ptTicket.
@@ -362,6 +395,9 @@ Public Class ColProyectosMega1CompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ObtenerCadenaConexionCompletedEventHandler(ByVal sender As Object, ByVal e As ObtenerCadenaConexionCompletedEventArgs)
+
 ''' <summary>
 ''' Two slots: the String result at 0 and the reply status at 1.
 ''' </summary>
@@ -394,6 +430,9 @@ Public Class ObtenerCadenaConexionCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ObtenerCadenaConexionDSNCompletedEventHandler(ByVal sender As Object, ByVal e As ObtenerCadenaConexionDSNCompletedEventArgs)
 
 ''' <summary>
 ''' This class has no Result property. The reply status is at slot 0 and the two strings are at
@@ -434,6 +473,9 @@ Public Class ObtenerCadenaConexionDSNCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ABC_AppProyCompletedEventHandler(ByVal sender As Object, ByVal e As ABC_AppProyCompletedEventArgs)
 
 ''' <summary>
 ''' Four slots: the Integer result, the ticket, the AppProy object and the reply status.
@@ -488,6 +530,9 @@ Public Class ABC_AppProyCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub CargaAppProyCompletedEventHandler(ByVal sender As Object, ByVal e As CargaAppProyCompletedEventArgs)
+
 ''' <summary>
 ''' Three slots: the AppProy object at 0, the ticket at 1 and the reply status at 2.
 ''' </summary>
@@ -528,6 +573,9 @@ Public Class CargaAppProyCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColAppProyCompletedEventHandler(ByVal sender As Object, ByVal e As ColAppProyCompletedEventArgs)
+
 ''' <summary>
 ''' Three slots: DataSet, ticket and reply status, in that order.
 ''' </summary>
@@ -566,6 +614,9 @@ Public Class ColAppProyCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColAppProyTipoCompletedEventHandler(ByVal sender As Object, ByVal e As ColAppProyTipoCompletedEventArgs)
+
 ''' <summary>
 ''' One slot only, holding the DataSet, with no ticket or status.
 ''' </summary>
@@ -589,6 +640,9 @@ Public Class ColAppProyTipoCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColBusAppProyCompletedEventHandler(ByVal sender As Object, ByVal e As ColBusAppProyCompletedEventArgs)
 
 ''' <summary>
 ''' Four slots: the DataSet, pnProy, pnApp and the reply status. There is no ticket, so the two
@@ -640,6 +694,9 @@ Public Class ColBusAppProyCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColResponsableAdministrarCompletedEventHandler(ByVal sender As Object, ByVal e As ColResponsableAdministrarCompletedEventArgs)
+
 ''' <summary>
 ''' Three slots: DataSet, ticket and reply status.
 ''' </summary>
@@ -678,6 +735,9 @@ Public Class ColResponsableAdministrarCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ValidaUsrForaneoCompletedEventHandler(ByVal sender As Object, ByVal e As ValidaUsrForaneoCompletedEventArgs)
+
 ''' <summary>
 ''' One slot only, holding a String, with no ticket or status. A failed call shows only through
 ''' Error or Cancelled.
@@ -704,6 +764,9 @@ Public Class ValidaUsrForaneoCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ValidaUsrForaneoIPCompletedEventHandler(ByVal sender As Object, ByVal e As ValidaUsrForaneoIPCompletedEventArgs)
+
 ''' <summary>
 ''' One slot only, holding a String, with no ticket or status, as in ValidaUsrForaneo.
 ''' </summary>
@@ -727,6 +790,9 @@ Public Class ValidaUsrForaneoIPCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColDynamicUsrCompletedEventHandler(ByVal sender As Object, ByVal e As ColDynamicUsrCompletedEventArgs)
 
 ''' <summary>
 ''' Three slots: DataSet, ticket and reply status.
@@ -766,6 +832,9 @@ Public Class ColDynamicUsrCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColIdentificador_sistemaCompletedEventHandler(ByVal sender As Object, ByVal e As ColIdentificador_sistemaCompletedEventArgs)
+
 ''' <summary>
 ''' Three slots: DataSet, ticket and reply status.
 ''' </summary>
@@ -803,6 +872,9 @@ Public Class ColIdentificador_sistemaCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub Genera_ArchivoCompletedEventHandler(ByVal sender As Object, ByVal e As Genera_ArchivoCompletedEventArgs)
 
 ''' <summary>
 ''' Three slots: DataSet, ticket and reply status. Result is a DataSet even though the call name
@@ -843,6 +915,9 @@ Public Class Genera_ArchivoCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColDynamicUsrDataCompletedEventHandler(ByVal sender As Object, ByVal e As ColDynamicUsrDataCompletedEventArgs)
+
 ''' <summary>
 ''' Three slots: DataSet, ticket and reply status, matching ColDynamicUsr.
 ''' </summary>
@@ -881,6 +956,9 @@ Public Class ColDynamicUsrDataCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GeneraNombreArchivoCompletedEventHandler(ByVal sender As Object, ByVal e As GeneraNombreArchivoCompletedEventArgs)
+
 ''' <summary>
 ''' One slot only, holding a String, with no ticket or status.
 ''' </summary>
@@ -906,6 +984,9 @@ Public Class GeneraNombreArchivoCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub BuscaXNombreTablaCompletedEventHandler(ByVal sender As Object, ByVal e As BuscaXNombreTablaCompletedEventArgs)
 
 ''' <summary>
 ''' Three slots: DataSet, ticket and reply status.
@@ -945,6 +1026,9 @@ Public Class BuscaXNombreTablaCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub RptAdminPerfilPermisosCompletedEventHandler(ByVal sender As Object, ByVal e As RptAdminPerfilPermisosCompletedEventArgs)
+
 ''' <summary>
 ''' Three slots: DataSet, ticket and reply status.
 ''' </summary>
@@ -982,6 +1066,9 @@ Public Class RptAdminPerfilPermisosCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub RptAdminUsrXGrupoCompletedEventHandler(ByVal sender As Object, ByVal e As RptAdminUsrXGrupoCompletedEventArgs)
 
 ''' <summary>
 ''' Three slots: DataSet, ticket and reply status.
@@ -1021,6 +1108,9 @@ Public Class RptAdminUsrXGrupoCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub RptAdminUsrXPerfilCompletedEventHandler(ByVal sender As Object, ByVal e As RptAdminUsrXPerfilCompletedEventArgs)
+
 ''' <summary>
 ''' Three slots: DataSet, ticket and reply status.
 ''' </summary>
@@ -1059,6 +1149,9 @@ Public Class RptAdminUsrXPerfilCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub CambiarUltLoginCompletedEventHandler(ByVal sender As Object, ByVal e As CambiarUltLoginCompletedEventArgs)
+
 ''' <summary>
 ''' Three slots: DataSet, ticket and reply status. Result is a DataSet here, not a flag.
 ''' </summary>
@@ -1096,6 +1189,9 @@ Public Class CambiarUltLoginCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub RegistraAccesoConsultasCompletedEventHandler(ByVal sender As Object, ByVal e As RegistraAccesoConsultasCompletedEventArgs)
 
 ''' <summary>
 ''' Three slots: the Boolean result, the ticket and the reply status.
@@ -1139,6 +1235,9 @@ Public Class RegistraAccesoConsultasCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub RegistraAccesoDigitalizacionCompletedEventHandler(ByVal sender As Object, ByVal e As RegistraAccesoDigitalizacionCompletedEventArgs)
 
 ''' <summary>
 ''' Three slots: the Boolean result, the ticket and the reply status, laid out like

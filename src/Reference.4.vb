@@ -9,6 +9,9 @@ Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub CargaConexionesCompletedEventHandler(ByVal sender As Object, ByVal e As CargaConexionesCompletedEventArgs)
+
 ''' <summary>
 ''' Completion data for loading connections. There is no main value, only a ticket at index 0
 ''' and a response at index 1. Every getter throws if the call failed or was cancelled, so check
@@ -62,6 +65,9 @@ Public Class CargaConexionesCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub CargaConexionDiccionarioCompletedEventHandler(ByVal sender As Object, ByVal e As CargaConexionDiccionarioCompletedEventArgs)
+
 ''' <summary>
 ''' Completion data holding only a String Result. There is no ticket or response here, so
 ''' failure detail arrives only through Error.
@@ -88,6 +94,9 @@ Public Class CargaConexionDiccionarioCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub CargaPWD_XMLCFGCompletedEventHandler(ByVal sender As Object, ByVal e As CargaPWD_XMLCFGCompletedEventArgs)
 
 ''' <summary>
 ''' Completion data with a String Result at index 0 and the response at index 1. There is no
@@ -125,6 +134,9 @@ Public Class CargaPWD_XMLCFGCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub AsignaPWD_XMLCFGCompletedEventHandler(ByVal sender As Object, ByVal e As AsignaPWD_XMLCFGCompletedEventArgs)
+
 ''' <summary>
 ''' Same layout as CargaPWD_XMLCFGCompletedEventArgs: a String Result at index 0 and the
 ''' response at index 1.
@@ -156,6 +168,9 @@ Public Class AsignaPWD_XMLCFGCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ABC_PerfilIdentidadUsrCompletedEventHandler(ByVal sender As Object, ByVal e As ABC_PerfilIdentidadUsrCompletedEventArgs)
 
 ''' <summary>
 ''' Completion data with four values: an Integer Result, the ticket, a PerfilUsuario exposed as
@@ -210,6 +225,9 @@ Public Class ABC_PerfilIdentidadUsrCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ABC_PerfilUsuarioCompletedEventHandler(ByVal sender As Object, ByVal e As ABC_PerfilUsuarioCompletedEventArgs)
+
 ''' <summary>
 ''' Completion data with four values: an Integer Result, the ticket, the PerfilUsuario at index
 ''' 2, and the response at index 3.
@@ -257,6 +275,9 @@ Public Class ABC_PerfilUsuarioCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ABC_PermisoPerfilUsuarioCompletedEventHandler(ByVal sender As Object, ByVal e As ABC_PermisoPerfilUsuarioCompletedEventArgs)
+
 ''' <summary>
 ''' Completion data with three values and no profile object. The response is at index 2, not 3
 ''' as in ABC_PerfilUsuarioCompletedEventArgs.
@@ -298,6 +319,9 @@ Public Class ABC_PermisoPerfilUsuarioCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ABC_PermisoPerfilUsuarioPorCadenaCompletedEventHandler(ByVal sender As Object, ByVal e As ABC_PermisoPerfilUsuarioPorCadenaCompletedEventArgs)
+
 ''' <summary>
 ''' Same three-value layout as ABC_PermisoPerfilUsuarioCompletedEventArgs: an Integer Result,
 ''' the ticket, and the response at index 2.
@@ -336,6 +360,9 @@ Public Class ABC_PermisoPerfilUsuarioPorCadenaCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ABC_PerfilUsuarioProyectoCompletedEventHandler(ByVal sender As Object, ByVal e As ABC_PerfilUsuarioProyectoCompletedEventArgs)
 
 ''' <summary>
 ''' Completion data with four values: an Integer Result, the ticket, a Proyecto at index 2, and
@@ -385,6 +412,9 @@ Public Class ABC_PerfilUsuarioProyectoCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ObtenLoginCompletedEventHandler(ByVal sender As Object, ByVal e As ObtenLoginCompletedEventArgs)
+
 ''' <summary>
 ''' Completion data for the login call. The ticket is the Result itself at index 0, so this
 ''' class has no ptTicket property.
@@ -419,6 +449,9 @@ Public Class ObtenLoginCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub DesencriptarPwdSCCompletedEventHandler(ByVal sender As Object, ByVal e As DesencriptarPwdSCCompletedEventArgs)
+
 ''' <summary>
 ''' Completion data with a String Result at index 0 and the response at index 1. There is no
 ''' ticket property.
@@ -450,6 +483,9 @@ Public Class DesencriptarPwdSCCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub EncriptarPwdSCCompletedEventHandler(ByVal sender As Object, ByVal e As EncriptarPwdSCCompletedEventArgs)
 
 ''' <summary>
 ''' Same two-value layout as DesencriptarPwdSCCompletedEventArgs: a String Result and the
@@ -483,6 +519,9 @@ Public Class EncriptarPwdSCCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub CargaConexionClienteCompletedEventHandler(ByVal sender As Object, ByVal e As CargaConexionClienteCompletedEventArgs)
+
 ''' <summary>
 ''' Completion data holding only a String Result. Errors reach the caller only through Error,
 ''' and there is no response object.
@@ -507,6 +546,9 @@ Public Class CargaConexionClienteCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub Cambiar_DynamicUsrDataCompletedEventHandler(ByVal sender As Object, ByVal e As Cambiar_DynamicUsrDataCompletedEventArgs)
 
 ''' <summary>
 ''' Completion data with four values: an Integer Result, the ticket, a DynamicUsrData at index
@@ -555,6 +597,9 @@ Public Class Cambiar_DynamicUsrDataCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub InsertCfgEmailCompletedEventHandler(ByVal sender As Object, ByVal e As InsertCfgEmailCompletedEventArgs)
+
 ''' <summary>
 ''' Completion data with a Boolean Result, the ticket under the name pTicket, and the response
 ''' at index 2.
@@ -600,6 +645,9 @@ Public Class InsertCfgEmailCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub DeleteCfgEmailCompletedEventHandler(ByVal sender As Object, ByVal e As DeleteCfgEmailCompletedEventArgs)
+
 ''' <summary>
 ''' Same layout as InsertCfgEmailCompletedEventArgs: a Boolean Result, pTicket at index 1, and
 ''' the response at index 2.
@@ -641,6 +689,9 @@ Public Class DeleteCfgEmailCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub UpdateCfgEmailCompletedEventHandler(ByVal sender As Object, ByVal e As UpdateCfgEmailCompletedEventArgs)
+
 ''' <summary>
 ''' Same layout as InsertCfgEmailCompletedEventArgs: a Boolean Result, pTicket at index 1, and
 ''' the response at index 2.
@@ -679,6 +730,9 @@ Public Class UpdateCfgEmailCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub SelectCfgEmailCompletedEventHandler(ByVal sender As Object, ByVal e As SelectCfgEmailCompletedEventArgs)
 
 ''' <summary>
 ''' Completion data with a DataSet Result, the ticket as pTicket, and the response at index 2.
@@ -720,6 +774,9 @@ Public Class SelectCfgEmailCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetUserByNoIdentidadCompletedEventHandler(ByVal sender As Object, ByVal e As GetUserByNoIdentidadCompletedEventArgs)
+
 ''' <summary>
 ''' Completion data with a DataSet Result, ptTicket at index 1, and the response at index 2.
 ''' </summary>
@@ -758,6 +815,9 @@ Public Class GetUserByNoIdentidadCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetUserByUsrIDCompletedEventHandler(ByVal sender As Object, ByVal e As GetUserByUsrIDCompletedEventArgs)
+
 ''' <summary>
 ''' Same three-value DataSet layout as GetUserByNoIdentidadCompletedEventArgs.
 ''' </summary>
@@ -795,6 +855,9 @@ Public Class GetUserByUsrIDCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub Get_EdigCompletedEventHandler(ByVal sender As Object, ByVal e As Get_EdigCompletedEventArgs)
 
 ''' <summary>
 ''' A DataSet Result, ptTicket and the response, in the same three-value order as the other
@@ -835,6 +898,9 @@ Public Class Get_EdigCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub Get_ProyectoCompletedEventHandler(ByVal sender As Object, ByVal e As Get_ProyectoCompletedEventArgs)
+
 ''' <summary>
 ''' A DataSet Result, ptTicket and the response, in the same three-value order.
 ''' </summary>
@@ -872,6 +938,9 @@ Public Class Get_ProyectoCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub Get_Tipo_LotesCompletedEventHandler(ByVal sender As Object, ByVal e As Get_Tipo_LotesCompletedEventArgs)
 
 ''' <summary>
 ''' A DataSet Result, ptTicket and the response, in the same three-value order.
@@ -911,6 +980,9 @@ Public Class Get_Tipo_LotesCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub Get_Tipo_Lotes_PermisoCompletedEventHandler(ByVal sender As Object, ByVal e As Get_Tipo_Lotes_PermisoCompletedEventArgs)
+
 ''' <summary>
 ''' A DataSet Result, ptTicket and the response, in the same three-value order.
 ''' </summary>
@@ -948,6 +1020,9 @@ Public Class Get_Tipo_Lotes_PermisoCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub Get_Cfg_EdigCompletedEventHandler(ByVal sender As Object, ByVal e As Get_Cfg_EdigCompletedEventArgs)
 
 ''' <summary>
 ''' A DataSet Result, ptTicket and the response, in the same three-value order.
@@ -987,6 +1062,9 @@ Public Class Get_Cfg_EdigCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub Set_Cfg_EdigACCompletedEventHandler(ByVal sender As Object, ByVal e As Set_Cfg_EdigACCompletedEventArgs)
+
 ''' <summary>
 ''' A DataSet Result, ptTicket and the response, in the same three-value order. The DataSet may
 ''' be Nothing.
@@ -1025,6 +1103,9 @@ Public Class Set_Cfg_EdigACCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetSettingCompletedEventHandler(ByVal sender As Object, ByVal e As GetSettingCompletedEventArgs)
 
 ''' <summary>
 ''' Completion data with a String Result, ptTicket at index 1, and the response at index 2.
@@ -1066,6 +1147,9 @@ Public Class GetSettingCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub Get_EdigIdCompletedEventHandler(ByVal sender As Object, ByVal e As Get_EdigIdCompletedEventArgs)
+
 ''' <summary>
 ''' Completion data with an Integer Result, ptTicket at index 1, and the response at index 2.
 ''' </summary>
@@ -1106,6 +1190,9 @@ Public Class Get_EdigIdCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub Get_Proy_CfgCompletedEventHandler(ByVal sender As Object, ByVal e As Get_Proy_CfgCompletedEventArgs)
+
 ''' <summary>
 ''' A DataSet Result, ptTicket and the response, in the same three-value order.
 ''' </summary>
@@ -1144,6 +1231,9 @@ Public Class Get_Proy_CfgCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub Get_TipoLote_CfgCompletedEventHandler(ByVal sender As Object, ByVal e As Get_TipoLote_CfgCompletedEventArgs)
+
 ''' <summary>
 ''' A DataSet Result, ptTicket and the response, in the same three-value order.
 ''' </summary>
@@ -1181,6 +1271,9 @@ Public Class Get_TipoLote_CfgCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub Get_Cfg_CBEdigCompletedEventHandler(ByVal sender As Object, ByVal e As Get_Cfg_CBEdigCompletedEventArgs)
 
 ''' <summary>
 ''' A DataSet Result, ptTicket and the response, in the same three-value order. Each getter

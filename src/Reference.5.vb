@@ -7,6 +7,9 @@ Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub Get_Tipos_DocCompletedEventHandler(ByVal sender As Object, ByVal e As Get_Tipos_DocCompletedEventArgs)
+
 ''' <summary>
 ''' Wraps the reply to the asynchronous Get_Tipos_Doc call. The properties read results as slot
 ''' 0 the DataSet, slot 1 the ticket and slot 2 the status reply, so whatever builds the array
@@ -66,6 +69,9 @@ Public Class Get_Tipos_DocCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ABC_CFGCBEDigCompletedEventHandler(ByVal sender As Object, ByVal e As ABC_CFGCBEDigCompletedEventArgs)
+
 ''' <summary>
 ''' There is no return value here, so the slots are 0 the ticket and 1 the status reply. Both
 ''' getters throw if the call failed or was cancelled.
@@ -97,6 +103,9 @@ Public Class ABC_CFGCBEDigCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub Get_Tipo_StreamCompletedEventHandler(ByVal sender As Object, ByVal e As Get_Tipo_StreamCompletedEventArgs)
 
 ''' <summary>
 ''' Same three-slot layout as Get_Tipos_Doc: 0 the DataSet, 1 the ticket, 2 the status reply.
@@ -136,6 +145,9 @@ Public Class Get_Tipo_StreamCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub CfgStreamXCB_ABCCompletedEventHandler(ByVal sender As Object, ByVal e As CfgStreamXCB_ABCCompletedEventArgs)
+
 ''' <summary>
 ''' There is no return value here: slot 0 is the ticket and slot 1 the status reply.
 ''' </summary>
@@ -166,6 +178,9 @@ Public Class CfgStreamXCB_ABCCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub DatosIdentidadUsrSPCompletedEventHandler(ByVal sender As Object, ByVal e As DatosIdentidadUsrSPCompletedEventArgs)
 
 ''' <summary>
 ''' Slot 0 is an IdentidadUsr record rather than a DataSet, followed by 1 the ticket and 2 the
@@ -206,6 +221,9 @@ Public Class DatosIdentidadUsrSPCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ObtenLoginAsCompletedEventHandler(ByVal sender As Object, ByVal e As ObtenLoginAsCompletedEventArgs)
+
 ''' <summary>
 ''' The ticket is the return value at slot 0, and slot 1 is the status reply. There is no
 ''' separate ticket output.
@@ -237,6 +255,9 @@ Public Class ObtenLoginAsCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub AsLoginCompletedEventHandler(ByVal sender As Object, ByVal e As AsLoginCompletedEventArgs)
 
 ''' <summary>
 ''' Slot 0 is the returned ticket and slot 1 the reply. The reply property is spelled respuesta
@@ -270,6 +291,9 @@ Public Class AsLoginCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ASLoginCustomCompletedEventHandler(ByVal sender As Object, ByVal e As ASLoginCustomCompletedEventArgs)
+
 ''' <summary>
 ''' Same layout and property names as AsLogin: 0 the ticket, 1 the reply read through respuesta.
 ''' </summary>
@@ -301,6 +325,9 @@ Public Class ASLoginCustomCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ASLoginCustom1CompletedEventHandler(ByVal sender As Object, ByVal e As ASLoginCustom1CompletedEventArgs)
+
 ''' <summary>
 ''' Same layout and property names as AsLogin: 0 the ticket, 1 the reply read through respuesta.
 ''' </summary>
@@ -331,6 +358,9 @@ Public Class ASLoginCustom1CompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetLoginMetadataCompletedEventHandler(ByVal sender As Object, ByVal e As GetLoginMetadataCompletedEventArgs)
 
 ''' <summary>
 ''' Slot 0 holds an array of Metadatos and slot 1 the reply, read through respuesta. This class
@@ -367,6 +397,9 @@ Public Class GetLoginMetadataCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ProyectoIncidenciasGetCompletedEventHandler(ByVal sender As Object, ByVal e As ProyectoIncidenciasGetCompletedEventArgs)
 
 ''' <summary>
 ''' Slots: 0 the DataSet, 1 the ticket, 2 the status reply.
@@ -406,6 +439,9 @@ Public Class ProyectoIncidenciasGetCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetCerKeyCompletedEventHandler(ByVal sender As Object, ByVal e As GetCerKeyCompletedEventArgs)
+
 ''' <summary>
 ''' Slots: 0 the DataSet, 1 the ticket, 2 the status reply.
 ''' </summary>
@@ -443,6 +479,9 @@ Public Class GetCerKeyCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetJerarquiaGrupoAgenteCompletedEventHandler(ByVal sender As Object, ByVal e As GetJerarquiaGrupoAgenteCompletedEventArgs)
 
 ''' <summary>
 ''' Slots: 0 the DataSet, 1 the ticket, 2 the status reply.
@@ -482,6 +521,9 @@ Public Class GetJerarquiaGrupoAgenteCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetCerKeyXGrupoCompletedEventHandler(ByVal sender As Object, ByVal e As GetCerKeyXGrupoCompletedEventArgs)
+
 ''' <summary>
 ''' Slots: 0 the DataSet, 1 the ticket, 2 the status reply.
 ''' </summary>
@@ -519,6 +561,9 @@ Public Class GetCerKeyXGrupoCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub SetCertKeyXGrupoCompletedEventHandler(ByVal sender As Object, ByVal e As SetCertKeyXGrupoCompletedEventArgs)
 
 ''' <summary>
 ''' Slots: 0 the DataSet, 1 the ticket, 2 the status reply.
@@ -558,6 +603,9 @@ Public Class SetCertKeyXGrupoCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub CertKeyABCCompletedEventHandler(ByVal sender As Object, ByVal e As CertKeyABCCompletedEventArgs)
+
 ''' <summary>
 ''' Slots: 0 the DataSet, 1 the ticket, 2 the status reply.
 ''' </summary>
@@ -595,6 +643,9 @@ Public Class CertKeyABCCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub DeleteAgenteXCertCompletedEventHandler(ByVal sender As Object, ByVal e As DeleteAgenteXCertCompletedEventArgs)
 
 ''' <summary>
 ''' Slots: 0 the DataSet, 1 the ticket, 2 the status reply.
@@ -634,6 +685,9 @@ Public Class DeleteAgenteXCertCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub AgenteABCCompletedEventHandler(ByVal sender As Object, ByVal e As AgenteABCCompletedEventArgs)
+
 ''' <summary>
 ''' Slots: 0 the DataSet, 1 the ticket, 2 the status reply.
 ''' </summary>
@@ -671,6 +725,9 @@ Public Class AgenteABCCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetAgenteCompletedEventHandler(ByVal sender As Object, ByVal e As GetAgenteCompletedEventArgs)
 
 ''' <summary>
 ''' Slots: 0 the DataSet, 1 the ticket, 2 the status reply.
@@ -710,6 +767,9 @@ Public Class GetAgenteCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub AGENTEGRUPOABCCompletedEventHandler(ByVal sender As Object, ByVal e As AGENTEGRUPOABCCompletedEventArgs)
+
 ''' <summary>
 ''' Slots: 0 the DataSet, 1 the ticket, 2 the status reply.
 ''' </summary>
@@ -747,6 +807,9 @@ Public Class AGENTEGRUPOABCCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub SetAgenteXGrupoCompletedEventHandler(ByVal sender As Object, ByVal e As SetAgenteXGrupoCompletedEventArgs)
 
 ''' <summary>
 ''' Slots: 0 the DataSet, 1 the ticket, 2 the status reply.
@@ -786,6 +849,9 @@ Public Class SetAgenteXGrupoCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetAgenteXGrupoCompletedEventHandler(ByVal sender As Object, ByVal e As GetAgenteXGrupoCompletedEventArgs)
+
 ''' <summary>
 ''' Slots: 0 the DataSet, 1 the ticket, 2 the status reply.
 ''' </summary>
@@ -823,6 +889,9 @@ Public Class GetAgenteXGrupoCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetAllCertsXSelectionCompletedEventHandler(ByVal sender As Object, ByVal e As GetAllCertsXSelectionCompletedEventArgs)
 
 ''' <summary>
 ''' Slots: 0 the DataSet, 1 the ticket, 2 the status reply.
@@ -862,6 +931,9 @@ Public Class GetAllCertsXSelectionCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColDomCompletedEventHandler(ByVal sender As Object, ByVal e As ColDomCompletedEventArgs)
+
 ''' <summary>
 ''' Slots: 0 the DataSet, 1 the ticket, 2 the status reply.
 ''' </summary>
@@ -899,6 +971,9 @@ Public Class ColDomCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ABC_DomicilioCompletedEventHandler(ByVal sender As Object, ByVal e As ABC_DomicilioCompletedEventArgs)
 
 ''' <summary>
 ''' There are four slots here: 0 the Integer result, 1 the ticket, 2 the Domicilio record, 3 the
@@ -949,6 +1024,9 @@ Public Class ABC_DomicilioCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ABC_DynamicUsrCompletedEventHandler(ByVal sender As Object, ByVal e As ABC_DynamicUsrCompletedEventArgs)
+
 ''' <summary>
 ''' Four slots: 0 the Integer result, 1 the ticket, 2 the DynamicUsr record, 3 the status reply.
 ''' </summary>
@@ -994,6 +1072,9 @@ Public Class ABC_DynamicUsrCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ABC_Identificador_sistemaCompletedEventHandler(ByVal sender As Object, ByVal e As ABC_Identificador_sistemaCompletedEventArgs)
 
 ''' <summary>
 ''' Four slots: 0 the Integer result, 1 the ticket, 2 the Identificador_sistema record, 3 the
@@ -1042,6 +1123,9 @@ Public Class ABC_Identificador_sistemaCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ABC_DynamicUsrDataCompletedEventHandler(ByVal sender As Object, ByVal e As ABC_DynamicUsrDataCompletedEventArgs)
+
 ''' <summary>
 ''' Four slots: 0 the Integer result, 1 the ticket, 2 the DynamicUsrData record, 3 the status
 ''' reply.
@@ -1089,6 +1173,9 @@ Public Class ABC_DynamicUsrDataCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub LoginCompletedEventHandler(ByVal sender As Object, ByVal e As LoginCompletedEventArgs)
+
 ''' <summary>
 ''' The ticket is the return value at slot 0, and slot 1 is the status reply.
 ''' </summary>
@@ -1119,6 +1206,9 @@ Public Class LoginCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub LoginSinProyectoCompletedEventHandler(ByVal sender As Object, ByVal e As LoginSinProyectoCompletedEventArgs)
 
 ''' <summary>
 ''' The ticket is the return value at slot 0, and slot 1 is the status reply.
@@ -1151,6 +1241,9 @@ Public Class LoginSinProyectoCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub LogOffCompletedEventHandler(ByVal sender As Object, ByVal e As LogOffCompletedEventArgs)
+
 ''' <summary>
 ''' This class has a single slot, the ticket. With no status reply, the only way to judge the
 ''' outcome is through Error and Cancelled, or by the ticket getter throwing.
@@ -1175,6 +1268,9 @@ Public Class LogOffCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ActualizarTicketCompletedEventHandler(ByVal sender As Object, ByVal e As ActualizarTicketCompletedEventArgs)
 
 ''' <summary>
 ''' Slot 0 is the ticket and slot 1 the status reply. The ticket property is spelled pTicket

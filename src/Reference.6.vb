@@ -9,6 +9,9 @@ Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub CambiarPasswordCompletedEventHandler(ByVal sender As Object, ByVal e As CambiarPasswordCompletedEventArgs)
+
 ''' <summary>
 ''' Completion data for the asynchronous CambiarPassword call. The results array has the web
 ''' method's return value at index 0 and its ByRef parameters after it, in declaration order.
@@ -67,6 +70,9 @@ Public Class CambiarPasswordCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ASCambiarPasswordCompletedEventHandler(ByVal sender As Object, ByVal e As ASCambiarPasswordCompletedEventArgs)
+
 ''' <summary>
 ''' Same layout as CambiarPasswordCompletedEventArgs: Respuesta at index 0, returned ticket at
 ''' index 1.
@@ -98,6 +104,9 @@ Public Class ASCambiarPasswordCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub CambiarPasswordAjenoCompletedEventHandler(ByVal sender As Object, ByVal e As CambiarPasswordAjenoCompletedEventArgs)
 
 ''' <summary>
 ''' Respuesta at index 0 and returned ticket at index 1, matching the other password-change
@@ -131,6 +140,9 @@ Public Class CambiarPasswordAjenoCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ResetearPasswordCompletedEventHandler(ByVal sender As Object, ByVal e As ResetearPasswordCompletedEventArgs)
+
 ''' <summary>
 ''' Respuesta at index 0 and returned ticket at index 1.
 ''' </summary>
@@ -162,6 +174,9 @@ Public Class ResetearPasswordCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ASResetearPasswordCompletedEventHandler(ByVal sender As Object, ByVal e As ASResetearPasswordCompletedEventArgs)
+
 ''' <summary>
 ''' Respuesta at index 0 and returned ticket at index 1.
 ''' </summary>
@@ -192,6 +207,9 @@ Public Class ASResetearPasswordCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ScriptValidaPwdCompletedEventHandler(ByVal sender As Object, ByVal e As ScriptValidaPwdCompletedEventArgs)
 
 ''' <summary>
 ''' Four slots: Respuesta at 0, ticket at 1, then the two ByRef strings, pstrScript at 2 and
@@ -242,6 +260,9 @@ Public Class ScriptValidaPwdCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ValidaPermisoCompletedEventHandler(ByVal sender As Object, ByVal e As ValidaPermisoCompletedEventArgs)
+
 ''' <summary>
 ''' ValidaPermiso has no ByRef parameters, so the array carries only the Respuesta at index 0
 ''' and there is no returned ticket to read.
@@ -267,6 +288,9 @@ Public Class ValidaPermisoCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ValidaPermiso_PIIDCompletedEventHandler(ByVal sender As Object, ByVal e As ValidaPermiso_PIIDCompletedEventArgs)
+
 ''' <summary>
 ''' Like ValidaPermiso, only the Respuesta at index 0; no other slots exist.
 ''' </summary>
@@ -290,6 +314,9 @@ Public Class ValidaPermiso_PIIDCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub CargaAplicacionCompletedEventHandler(ByVal sender As Object, ByVal e As CargaAplicacionCompletedEventArgs)
 
 ''' <summary>
 ''' Loaded entity at index 0, ticket at 1, Respuesta at 2. The call's status object is in
@@ -330,6 +357,9 @@ Public Class CargaAplicacionCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub CargaVersionAplicacionCompletedEventHandler(ByVal sender As Object, ByVal e As CargaVersionAplicacionCompletedEventArgs)
+
 ''' <summary>
 ''' Loaded VersionAplicacion at index 0, ticket at 1, Respuesta at 2.
 ''' </summary>
@@ -368,6 +398,9 @@ Public Class CargaVersionAplicacionCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub CargaPermisoCompletedEventHandler(ByVal sender As Object, ByVal e As CargaPermisoCompletedEventArgs)
+
 ''' <summary>
 ''' Loaded Permiso at index 0, ticket at 1, Respuesta at 2.
 ''' </summary>
@@ -405,6 +438,9 @@ Public Class CargaPermisoCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColAplicacionCompletedEventHandler(ByVal sender As Object, ByVal e As ColAplicacionCompletedEventArgs)
 
 ''' <summary>
 ''' DataSet at index 0, ticket at 1, Respuesta at 2. Table and column names come from the
@@ -446,6 +482,9 @@ Public Class ColAplicacionCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColEstacionTrabajoCompletedEventHandler(ByVal sender As Object, ByVal e As ColEstacionTrabajoCompletedEventArgs)
+
 ''' <summary>
 ''' Same DataSet, ticket, Respuesta layout as ColAplicacion.
 ''' </summary>
@@ -483,6 +522,9 @@ Public Class ColEstacionTrabajoCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColVersionAplicacionCompletedEventHandler(ByVal sender As Object, ByVal e As ColVersionAplicacionCompletedEventArgs)
 
 ''' <summary>
 ''' DataSet at index 0, ticket at 1, Respuesta at 2.
@@ -522,6 +564,9 @@ Public Class ColVersionAplicacionCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColPermisosVersionAplicacionCompletedEventHandler(ByVal sender As Object, ByVal e As ColPermisosVersionAplicacionCompletedEventArgs)
+
 ''' <summary>
 ''' DataSet at index 0, ticket at 1, Respuesta at 2.
 ''' </summary>
@@ -559,6 +604,9 @@ Public Class ColPermisosVersionAplicacionCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColPermisosVerAp_HijosCompletedEventHandler(ByVal sender As Object, ByVal e As ColPermisosVerAp_HijosCompletedEventArgs)
 
 ''' <summary>
 ''' DataSet at index 0, ticket at 1, Respuesta at 2.
@@ -598,6 +646,9 @@ Public Class ColPermisosVerAp_HijosCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColAplicacionVersionPermisoCompletedEventHandler(ByVal sender As Object, ByVal e As ColAplicacionVersionPermisoCompletedEventArgs)
+
 ''' <summary>
 ''' DataSet at index 0, ticket at 1, Respuesta at 2.
 ''' </summary>
@@ -635,6 +686,9 @@ Public Class ColAplicacionVersionPermisoCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColModulosVersionAplicacionCompletedEventHandler(ByVal sender As Object, ByVal e As ColModulosVersionAplicacionCompletedEventArgs)
 
 ''' <summary>
 ''' DataSet at index 0, ticket at 1, Respuesta at 2.
@@ -674,6 +728,9 @@ Public Class ColModulosVersionAplicacionCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColModulosReqVersionAplicacionCompletedEventHandler(ByVal sender As Object, ByVal e As ColModulosReqVersionAplicacionCompletedEventArgs)
+
 ''' <summary>
 ''' DataSet at index 0, ticket at 1, Respuesta at 2.
 ''' </summary>
@@ -711,6 +768,9 @@ Public Class ColModulosReqVersionAplicacionCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColRequerimientosModuloCompletedEventHandler(ByVal sender As Object, ByVal e As ColRequerimientosModuloCompletedEventArgs)
 
 ''' <summary>
 ''' DataSet at index 0, ticket at 1, Respuesta at 2.
@@ -750,6 +810,9 @@ Public Class ColRequerimientosModuloCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColRequerimientosXModuloIDCompletedEventHandler(ByVal sender As Object, ByVal e As ColRequerimientosXModuloIDCompletedEventArgs)
+
 ''' <summary>
 ''' DataSet at index 0, ticket at 1, Respuesta at 2.
 ''' </summary>
@@ -787,6 +850,9 @@ Public Class ColRequerimientosXModuloIDCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ABC_EstacionTrabajoCompletedEventHandler(ByVal sender As Object, ByVal e As ABC_EstacionTrabajoCompletedEventArgs)
 
 ''' <summary>
 ''' Four slots: the Integer return value at 0, ticket at 1, the EstacionTrabajo as sent back at
@@ -837,6 +903,9 @@ Public Class ABC_EstacionTrabajoCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ABC_AplicacionCompletedEventHandler(ByVal sender As Object, ByVal e As ABC_AplicacionCompletedEventArgs)
+
 ''' <summary>
 ''' Integer return at 0, ticket at 1, the Aplicacion as sent back at 2, Respuesta at 3.
 ''' </summary>
@@ -883,6 +952,9 @@ Public Class ABC_AplicacionCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ABC_VersionAplicacionCompletedEventHandler(ByVal sender As Object, ByVal e As ABC_VersionAplicacionCompletedEventArgs)
+
 ''' <summary>
 ''' Integer return at 0, ticket at 1, the VersionAplicacion as sent back at 2, Respuesta at 3.
 ''' </summary>
@@ -927,6 +999,9 @@ Public Class ABC_VersionAplicacionCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ABC_PermisoCompletedEventHandler(ByVal sender As Object, ByVal e As ABC_PermisoCompletedEventArgs)
 
 ''' <summary>
 ''' Integer return at 0, ticket at 1, the Permiso as sent back at 2, Respuesta at 3.
@@ -973,6 +1048,9 @@ Public Class ABC_PermisoCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ABC_ModuloCompletedEventHandler(ByVal sender As Object, ByVal e As ABC_ModuloCompletedEventArgs)
+
 ''' <summary>
 ''' Integer return at 0, ticket at 1, the Modulo as sent back at 2, Respuesta at 3.
 ''' </summary>
@@ -1017,6 +1095,9 @@ Public Class ABC_ModuloCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ABC_RequerimientoCompletedEventHandler(ByVal sender As Object, ByVal e As ABC_RequerimientoCompletedEventArgs)
 
 ''' <summary>
 ''' Integer return at 0, ticket at 1, the Requerimiento as sent back at 2, Respuesta at 3.
@@ -1063,6 +1144,9 @@ Public Class ABC_RequerimientoCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ABC_ReqModuloCompletedEventHandler(ByVal sender As Object, ByVal e As ABC_ReqModuloCompletedEventArgs)
+
 ''' <summary>
 ''' Integer return at 0, ticket at 1, the ReqModulo as sent back at 2, Respuesta at 3.
 ''' </summary>
@@ -1108,6 +1192,9 @@ Public Class ABC_ReqModuloCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub CargaClienteCompletedEventHandler(ByVal sender As Object, ByVal e As CargaClienteCompletedEventArgs)
+
 ''' <summary>
 ''' Loaded Cliente at index 0, ticket at 1, Respuesta at 2.
 ''' </summary>
@@ -1145,6 +1232,9 @@ Public Class CargaClienteCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ABC_ClienteCompletedEventHandler(ByVal sender As Object, ByVal e As ABC_ClienteCompletedEventArgs)
 
 ''' <summary>
 ''' Integer return at 0, ticket at 1, the Cliente as sent back at 2, Respuesta at 3.
@@ -1190,6 +1280,9 @@ Public Class ABC_ClienteCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColProyectosCompletedEventHandler(ByVal sender As Object, ByVal e As ColProyectosCompletedEventArgs)
 
 ''' <summary>
 ''' ColProyectos has no ticket parameter, so Respuesta sits at index 1 instead of 2 and the

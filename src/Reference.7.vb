@@ -9,6 +9,9 @@ Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColClientesCompletedEventHandler(ByVal sender As Object, ByVal e As ColClientesCompletedEventArgs)
+
 ''' <summary>
 ''' Result of ColClientes, using the common three-slot layout: index 0 holds the returned
 ''' DataSet, 1 the IDTicket and 2 the Respuesta. Most classes below follow this layout, and only
@@ -70,6 +73,9 @@ Public Class ColClientesCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColClientesProyectosCompletedEventHandler(ByVal sender As Object, ByVal e As ColClientesProyectosCompletedEventArgs)
+
 ''' <summary>
 ''' Same three-slot layout as ColClientesCompletedEventArgs: DataSet, IDTicket, Respuesta.
 ''' </summary>
@@ -107,6 +113,9 @@ Public Class ColClientesProyectosCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColProyectosUsuarioCompletedEventHandler(ByVal sender As Object, ByVal e As ColProyectosUsuarioCompletedEventArgs)
 
 ''' <summary>
 ''' Same three-slot layout: DataSet, IDTicket, Respuesta.
@@ -146,6 +155,9 @@ Public Class ColProyectosUsuarioCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColProyectosUsuarioSVPCompletedEventHandler(ByVal sender As Object, ByVal e As ColProyectosUsuarioSVPCompletedEventArgs)
+
 ''' <summary>
 ''' Same three-slot layout: DataSet, IDTicket, Respuesta.
 ''' </summary>
@@ -183,6 +195,9 @@ Public Class ColProyectosUsuarioSVPCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub CargaProyectoCompletedEventHandler(ByVal sender As Object, ByVal e As CargaProyectoCompletedEventArgs)
 
 ''' <summary>
 ''' Three-slot layout with a Proyecto object in index 0 instead of a DataSet.
@@ -223,6 +238,9 @@ Public Class CargaProyectoCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ABC_ProyectoCompletedEventHandler(ByVal sender As Object, ByVal e As ABC_ProyectoCompletedEventArgs)
 
 ''' <summary>
 ''' Four-slot layout: index 0 holds the Integer result, 1 the IDTicket, 2 the Proyecto sent back
@@ -278,6 +296,9 @@ Public Class ABC_ProyectoCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColPermisosUsuarioProyectoCompletedEventHandler(ByVal sender As Object, ByVal e As ColPermisosUsuarioProyectoCompletedEventArgs)
+
 ''' <summary>
 ''' Same three-slot layout: DataSet, IDTicket, Respuesta. Compare
 ''' ColPermisosUsuarioProyectoSinTicketCompletedEventArgs, which has no ticket slot.
@@ -317,6 +338,9 @@ Public Class ColPermisosUsuarioProyectoCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColPermisosUsuarioProyectoSinTicketCompletedEventHandler(ByVal sender As Object, ByVal e As ColPermisosUsuarioProyectoSinTicketCompletedEventArgs)
+
 ''' <summary>
 ''' Two-slot layout with no IDTicket: index 0 holds the DataSet result and index 1 the
 ''' Respuesta. Code that copies the three-slot pattern from the sibling classes would read the
@@ -353,6 +377,9 @@ Public Class ColPermisosUsuarioProyectoSinTicketCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColPermisosUsuarioCompletedEventHandler(ByVal sender As Object, ByVal e As ColPermisosUsuarioCompletedEventArgs)
 
 ''' <summary>
 ''' Same three-slot layout: DataSet, IDTicket, Respuesta.
@@ -392,6 +419,9 @@ Public Class ColPermisosUsuarioCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColHistAccesoCompletedEventHandler(ByVal sender As Object, ByVal e As ColHistAccesoCompletedEventArgs)
+
 ''' <summary>
 ''' Same three-slot layout: DataSet, IDTicket, Respuesta.
 ''' </summary>
@@ -429,6 +459,9 @@ Public Class ColHistAccesoCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ObtenerHistAccesoCompletedEventHandler(ByVal sender As Object, ByVal e As ObtenerHistAccesoCompletedEventArgs)
 
 ''' <summary>
 ''' Three-slot layout with a HistAcceso object in index 0.
@@ -469,6 +502,9 @@ Public Class ObtenerHistAccesoCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub CargaPoliticaSesionCompletedEventHandler(ByVal sender As Object, ByVal e As CargaPoliticaSesionCompletedEventArgs)
+
 ''' <summary>
 ''' Three-slot layout with a PoliticaSesion object in index 0.
 ''' </summary>
@@ -506,6 +542,9 @@ Public Class CargaPoliticaSesionCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ABC_PoliticaSesionCompletedEventHandler(ByVal sender As Object, ByVal e As ABC_PoliticaSesionCompletedEventArgs)
 
 ''' <summary>
 ''' Same four-slot layout as ABC_ProyectoCompletedEventArgs, with a PoliticaSesion in index 2.
@@ -559,6 +598,9 @@ Public Class ABC_PoliticaSesionCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColPoliticasSesionCompletedEventHandler(ByVal sender As Object, ByVal e As ColPoliticasSesionCompletedEventArgs)
+
 ''' <summary>
 ''' Same three-slot layout: DataSet, IDTicket, Respuesta.
 ''' </summary>
@@ -597,6 +639,9 @@ Public Class ColPoliticasSesionCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub CargaPoliticaPwdCompletedEventHandler(ByVal sender As Object, ByVal e As CargaPoliticaPwdCompletedEventArgs)
+
 ''' <summary>
 ''' Three-slot layout with a PoliticaPwd object in index 0.
 ''' </summary>
@@ -634,6 +679,9 @@ Public Class CargaPoliticaPwdCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ABC_PoliticaPwdCompletedEventHandler(ByVal sender As Object, ByVal e As ABC_PoliticaPwdCompletedEventArgs)
 
 ''' <summary>
 ''' Same four-slot layout as the other ABC_ classes, with a PoliticaPwd in index 2.
@@ -686,6 +734,9 @@ Public Class ABC_PoliticaPwdCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColPoliticasPwdCompletedEventHandler(ByVal sender As Object, ByVal e As ColPoliticasPwdCompletedEventArgs)
+
 ''' <summary>
 ''' Same three-slot layout: DataSet, IDTicket, Respuesta.
 ''' </summary>
@@ -723,6 +774,9 @@ Public Class ColPoliticasPwdCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetCFGParametoCompletedEventHandler(ByVal sender As Object, ByVal e As GetCFGParametoCompletedEventArgs)
 
 ''' <summary>
 ''' Same three-slot layout: DataSet, IDTicket, Respuesta.
@@ -762,6 +816,9 @@ Public Class GetCFGParametoCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub SaveCFGParametoCompletedEventHandler(ByVal sender As Object, ByVal e As SaveCFGParametoCompletedEventArgs)
+
 ''' <summary>
 ''' Same three-slot layout: DataSet, IDTicket, Respuesta. Index 0 is read as a DataSet even
 ''' though the name points to a save.
@@ -800,6 +857,9 @@ Public Class SaveCFGParametoCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColClientexGrupoAdminCompletedEventHandler(ByVal sender As Object, ByVal e As ColClientexGrupoAdminCompletedEventArgs)
 
 ''' <summary>
 ''' Three-slot layout with a String in index 0 instead of a DataSet.
@@ -843,6 +903,9 @@ Public Class ColClientexGrupoAdminCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub DatosIdentidadUsrCompletedEventHandler(ByVal sender As Object, ByVal e As DatosIdentidadUsrCompletedEventArgs)
+
 ''' <summary>
 ''' Three-slot layout with an IdentidadUsr object in index 0.
 ''' </summary>
@@ -882,6 +945,9 @@ Public Class DatosIdentidadUsrCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColIdentidadUsrCompletedEventHandler(ByVal sender As Object, ByVal e As ColIdentidadUsrCompletedEventArgs)
+
 ''' <summary>
 ''' Same three-slot layout: DataSet, IDTicket, Respuesta.
 ''' </summary>
@@ -919,6 +985,9 @@ Public Class ColIdentidadUsrCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColIdentidadUsrRespCompletedEventHandler(ByVal sender As Object, ByVal e As ColIdentidadUsrRespCompletedEventArgs)
 
 ''' <summary>
 ''' Same three-slot layout: DataSet, IDTicket, Respuesta.
@@ -958,6 +1027,9 @@ Public Class ColIdentidadUsrRespCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColUsuariosCompletedEventHandler(ByVal sender As Object, ByVal e As ColUsuariosCompletedEventArgs)
+
 ''' <summary>
 ''' Same three-slot layout: DataSet, IDTicket, Respuesta.
 ''' </summary>
@@ -995,6 +1067,9 @@ Public Class ColUsuariosCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColPerfilesUsrCompletedEventHandler(ByVal sender As Object, ByVal e As ColPerfilesUsrCompletedEventArgs)
 
 ''' <summary>
 ''' Same three-slot layout: DataSet, IDTicket, Respuesta.
@@ -1034,6 +1109,9 @@ Public Class ColPerfilesUsrCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColPerfilesUsrPropioCompletedEventHandler(ByVal sender As Object, ByVal e As ColPerfilesUsrPropioCompletedEventArgs)
+
 ''' <summary>
 ''' Same three-slot layout: DataSet, IDTicket, Respuesta.
 ''' </summary>
@@ -1071,6 +1149,9 @@ Public Class ColPerfilesUsrPropioCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColUsuariosAdministrarCompletedEventHandler(ByVal sender As Object, ByVal e As ColUsuariosAdministrarCompletedEventArgs)
 
 ''' <summary>
 ''' Same three-slot layout: DataSet, IDTicket, Respuesta.
@@ -1110,6 +1191,9 @@ Public Class ColUsuariosAdministrarCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColUsuariosAdministrartodoCompletedEventHandler(ByVal sender As Object, ByVal e As ColUsuariosAdministrartodoCompletedEventArgs)
+
 ''' <summary>
 ''' Same three-slot layout: DataSet, IDTicket, Respuesta.
 ''' </summary>
@@ -1147,6 +1231,9 @@ Public Class ColUsuariosAdministrartodoCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ABC_IdentidadUsrCompletedEventHandler(ByVal sender As Object, ByVal e As ABC_IdentidadUsrCompletedEventArgs)
 
 ''' <summary>
 ''' Same four-slot layout as the other ABC_ classes, with an IdentidadUsr in index 2.
@@ -1198,6 +1285,9 @@ Public Class ABC_IdentidadUsrCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColGrupoAdminCompletedEventHandler(ByVal sender As Object, ByVal e As ColGrupoAdminCompletedEventArgs)
 
 ''' <summary>
 ''' Four-slot layout, unlike most classes here: index 0 holds the DataSet result, 1 the
@@ -1254,6 +1344,96 @@ Public Class ColGrupoAdminCompletedEventArgs
     ''' Respuesta is at index 3 here, not 2. Index 2 holds the Integer, and casting it to
     ''' Respuesta would throw InvalidCastException.
     ''' </summary>
+    Public ReadOnly Property pRespuesta() As Respuesta
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(3),Respuesta)
+        End Get
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColGrupoAdminHijosCompletedEventHandler(ByVal sender As Object, ByVal e As ColGrupoAdminHijosCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class ColGrupoAdminHijosCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As System.Data.DataSet
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),System.Data.DataSet)
+        End Get
+    End Property
+    
+    Public ReadOnly Property ptTicket() As IDTicket
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(1),IDTicket)
+        End Get
+    End Property
+    
+    Public ReadOnly Property aGupoAdminID() As Integer
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(2),Integer)
+        End Get
+    End Property
+    
+    Public ReadOnly Property pRespuesta() As Respuesta
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(3),Respuesta)
+        End Get
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ColGrupoAdminSoloHijosCompletedEventHandler(ByVal sender As Object, ByVal e As ColGrupoAdminSoloHijosCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class ColGrupoAdminSoloHijosCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As System.Data.DataSet
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),System.Data.DataSet)
+        End Get
+    End Property
+    
+    Public ReadOnly Property ptTicket() As IDTicket
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(1),IDTicket)
+        End Get
+    End Property
+    
+    Public ReadOnly Property aGupoAdminID() As Integer
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(2),Integer)
+        End Get
+    End Property
+    
     Public ReadOnly Property pRespuesta() As Respuesta
         Get
             Me.RaiseExceptionIfNecessary

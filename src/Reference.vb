@@ -1863,3 +1863,25 @@ Public Class Persistencia
         End Set
     End Property
 End Class
+
+''' <summary>
+''' The kind of database that a Persistencia connection string is for.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9032.0"),  _
+ System.SerializableAttribute(),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://Syvirix.servicios/WsUsuarios/WsUsuarios")>  _
+Public Enum eTipoBD
+    SqlServer
+End Enum
+
+''' <summary>
+''' The operation that an ABC_ call carries out: add (Alta), delete (Baja) or change (Cambio).
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9032.0"),  _
+ System.SerializableAttribute(),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://Syvirix.servicios/WsUsuarios/WsUsuarios")>  _
+Public Enum OperacionesABC
+    Alta
+    Baja
+    Cambio
+End Enum

@@ -10,10 +10,10 @@ Public Class CSecurity
         Dim oxml As New Xml.XmlDocument
         oxml.LoadXml(KeyPair)
 
-        keypair = oxml.SelectSingleNode("RSAKeyValue/Modulus").InnerText.Substring(0, 16)
+        Me.keypair = oxml.SelectSingleNode("RSAKeyValue/Modulus").InnerText.Substring(0, 16)
         oxml.LoadXml(KeyPublic)
 
-        keypublic = oxml.SelectSingleNode("RSAKeyValue/Modulus").InnerText.Substring(0, 32)
+        Me.keypublic = oxml.SelectSingleNode("RSAKeyValue/Modulus").InnerText.Substring(0, 32)
         oxml = Nothing
     End Sub
 
