@@ -1355,89 +1355,27 @@ End Class
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
 Public Delegate Sub ColGrupoAdminHijosCompletedEventHandler(ByVal sender As Object, ByVal e As ColGrupoAdminHijosCompletedEventArgs)
 
-<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
- System.Diagnostics.DebuggerStepThroughAttribute(),  _
- System.ComponentModel.DesignerCategoryAttribute("code")>  _
+''' <summary>
+''' Same slots as ColGrupoAdminCompletedEventArgs, whose properties it reads through.
+''' </summary>
 Public Class ColGrupoAdminHijosCompletedEventArgs
-    Inherits System.ComponentModel.AsyncCompletedEventArgs
-    
-    Private results() As Object
+    Inherits ColGrupoAdminCompletedEventArgs
     
     Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
-        MyBase.New(exception, cancelled, userState)
-        Me.results = results
+        MyBase.New(results, exception, cancelled, userState)
     End Sub
-    
-    Public ReadOnly Property Result() As System.Data.DataSet
-        Get
-            Me.RaiseExceptionIfNecessary
-            Return CType(Me.results(0),System.Data.DataSet)
-        End Get
-    End Property
-    
-    Public ReadOnly Property ptTicket() As IDTicket
-        Get
-            Me.RaiseExceptionIfNecessary
-            Return CType(Me.results(1),IDTicket)
-        End Get
-    End Property
-    
-    Public ReadOnly Property aGupoAdminID() As Integer
-        Get
-            Me.RaiseExceptionIfNecessary
-            Return CType(Me.results(2),Integer)
-        End Get
-    End Property
-    
-    Public ReadOnly Property pRespuesta() As Respuesta
-        Get
-            Me.RaiseExceptionIfNecessary
-            Return CType(Me.results(3),Respuesta)
-        End Get
-    End Property
 End Class
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
 Public Delegate Sub ColGrupoAdminSoloHijosCompletedEventHandler(ByVal sender As Object, ByVal e As ColGrupoAdminSoloHijosCompletedEventArgs)
 
-<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
- System.Diagnostics.DebuggerStepThroughAttribute(),  _
- System.ComponentModel.DesignerCategoryAttribute("code")>  _
+''' <summary>
+''' Same slots as ColGrupoAdminCompletedEventArgs, whose properties it reads through.
+''' </summary>
 Public Class ColGrupoAdminSoloHijosCompletedEventArgs
-    Inherits System.ComponentModel.AsyncCompletedEventArgs
-    
-    Private results() As Object
+    Inherits ColGrupoAdminCompletedEventArgs
     
     Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
-        MyBase.New(exception, cancelled, userState)
-        Me.results = results
+        MyBase.New(results, exception, cancelled, userState)
     End Sub
-    
-    Public ReadOnly Property Result() As System.Data.DataSet
-        Get
-            Me.RaiseExceptionIfNecessary
-            Return CType(Me.results(0),System.Data.DataSet)
-        End Get
-    End Property
-    
-    Public ReadOnly Property ptTicket() As IDTicket
-        Get
-            Me.RaiseExceptionIfNecessary
-            Return CType(Me.results(1),IDTicket)
-        End Get
-    End Property
-    
-    Public ReadOnly Property aGupoAdminID() As Integer
-        Get
-            Me.RaiseExceptionIfNecessary
-            Return CType(Me.results(2),Integer)
-        End Get
-    End Property
-    
-    Public ReadOnly Property pRespuesta() As Respuesta
-        Get
-            Me.RaiseExceptionIfNecessary
-            Return CType(Me.results(3),Respuesta)
-        End Get
-    End Property
 End Class
