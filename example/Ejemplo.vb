@@ -10,7 +10,7 @@ Imports ControldeGeneracion.WsUsr
 Module Ejemplo
 
     Sub Main(ByVal args() As String)
-        Dim user As String = args(0), password As String = args(1), file As String = args(2)
+        Dim user As String = args(0), password As String = args(1), source As String = args(2)
 
         Dim core As New Core()
         Dim answer As New Respuesta()
@@ -27,11 +27,11 @@ Module Ejemplo
 
         Using rsa As New RSACryptoServiceProvider(2048)
             Dim security As New CSecurity(rsa.ToXmlString(True), rsa.ToXmlString(False))
-            Dim target As String = file & ".enc"
-            System.IO.File.Delete(target)
-            security.Encrypt(file, target)
-            Dim decrypted() As Byte = security.Decrypt(System.IO.File.ReadAllBytes(target))
-            Console.WriteLine("Decrypted equals original: " & decrypted.SequenceEqual(System.IO.File.ReadAllBytes(file)))
+            Dim target As String = source & ".enc"
+            File.Delete(target)
+            security.Encrypt(source, target)
+            Dim decrypted() As Byte = security.Decrypt(File.ReadAllBytes(target))
+            Console.WriteLine("Decrypted equals original: " & decrypted.SequenceEqual(File.ReadAllBytes(source)))
         End Using
     End Sub
 

@@ -101,8 +101,8 @@ Public Module WsUsuarios
 
     ' A DataSet or DataTable: one table named after the operation with one row of the request's
     ' simple values. An array: the request values of its element type. Any other type: the first
-    ' request value of that type, or a new one (an empty String) whose properties take the request values whose
-    ' parameter names end with the property's name.
+    ' request value of that type, else an empty String, or a new value whose properties take the
+    ' request values whose parameter names end with the property's name.
     Private Function Result(ByVal method As MethodInfo, ByVal request() As Object) As Object
         Dim type As Type = method.ReturnType
         Dim parameters() As ParameterInfo = method.GetParameters()

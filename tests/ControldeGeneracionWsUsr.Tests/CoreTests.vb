@@ -96,10 +96,8 @@ Public Class CoreTests
             Try
                 Dim returned As Object = method.Invoke(core, args)
                 Dim expected() As Object = Global.WsUsuarios.WsUsuarios.Answer(method, sent)
-                Dim k As Integer = 0
-                If method.ReturnType IsNot GetType(Void) Then
-                    If Text(returned) <> Text(expected(0)) Then failures.Add(method.Name & ": result " & Text(returned))
-                    k = 1
+                If method.ReturnType IsNot GetType(Void) AndAlso Text(returned) <> Text(expected(0)) Then
+                    failures.Add(method.Name & ": result " & Text(returned))
                 End If
                 For i As Integer = 0 To parameters.Length - 1
                     If parameters(i).ParameterType.IsByRef Then
