@@ -16,7 +16,7 @@ Partial Public Class Core
     ''' travels as an element named after the VB parameter, so renaming a parameter changes the
     ''' message on the wire.
     ''' </summary>
-    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://Digipro.servicios/WsUsuarios/WsUsuarios/ColPermisosPerfil", RequestNamespace:="http://Digipro.servicios/WsUsuarios/WsUsuarios", ResponseNamespace:="http://Digipro.servicios/WsUsuarios/WsUsuarios", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://Syvirix.servicios/WsUsuarios/WsUsuarios/ColPermisosPerfil", RequestNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", ResponseNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function ColPermisosPerfil(ByRef ptTicket As IDTicket, ByVal pnPerfilUsuarioID As Integer, ByRef pRespuesta As Respuesta) As System.Data.DataSet
         ' The string passed to Invoke must equal this method's own name, because the base
         ' class uses it to find this method's SOAP attributes. The array must list the
@@ -96,7 +96,7 @@ Partial Public Class Core
     ''' All-profiles query: the same ticket-in/ticket-out shape as ColPermisosPerfil, but with
     ''' no profile ID.
     ''' </summary>
-    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://Digipro.servicios/WsUsuarios/WsUsuarios/ColTodoslosPerfiles", RequestNamespace:="http://Digipro.servicios/WsUsuarios/WsUsuarios", ResponseNamespace:="http://Digipro.servicios/WsUsuarios/WsUsuarios", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://Syvirix.servicios/WsUsuarios/WsUsuarios/ColTodoslosPerfiles", RequestNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", ResponseNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function ColTodoslosPerfiles(ByRef ptTicket As IDTicket, ByRef pRespuesta As Respuesta) As System.Data.DataSet
         ' The array carries only ticket and response, matching the two parameters in order.
         Dim results() As Object = Me.Invoke("ColTodoslosPerfiles", New Object() {ptTicket, pRespuesta})
@@ -146,7 +146,7 @@ Partial Public Class Core
     ''' Unlike the query methods, the response is the return value and the ticket is the only
     ''' ByRef parameter.
     ''' </summary>
-    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://Digipro.servicios/WsUsuarios/WsUsuarios/RegistraIntentoAcceso", RequestNamespace:="http://Digipro.servicios/WsUsuarios/WsUsuarios", ResponseNamespace:="http://Digipro.servicios/WsUsuarios/WsUsuarios", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://Syvirix.servicios/WsUsuarios/WsUsuarios/RegistraIntentoAcceso", RequestNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", ResponseNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function RegistraIntentoAcceso(ByRef ptTicket As IDTicket, ByVal pnPermisoAplicacionID As Integer, ByVal pblnEsLogin As Boolean, ByVal pstrRespuestaID As String, ByVal pstrDescRespuesta As String) As Respuesta
         ' The five arguments go in declaration order; the two strings are sent as given, with
         ' no check made here.
@@ -201,7 +201,7 @@ Partial Public Class Core
     ''' Ten parameters are sent in this order. The two date bounds travel as strings exactly as
     ''' given, and the paging start and size are passed through unchecked.
     ''' </summary>
-    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://Digipro.servicios/WsUsuarios/WsUsuarios/ObtenerHistAccesoUsrxEvento", RequestNamespace:="http://Digipro.servicios/WsUsuarios/WsUsuarios", ResponseNamespace:="http://Digipro.servicios/WsUsuarios/WsUsuarios", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://Syvirix.servicios/WsUsuarios/WsUsuarios/ObtenerHistAccesoUsrxEvento", RequestNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", ResponseNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function ObtenerHistAccesoUsrxEvento(ByRef ptTicket As IDTicket, ByVal pnProyectoID As Integer, ByVal pnVersionAplicacionID As Integer, ByVal pnNoIdentidad As Integer, ByVal pnEventoId As Integer, ByVal FechaI As String, ByVal FechaF As String, ByVal inicioPaginacion As Integer, ByVal tamPaginacion As Integer, ByRef pRespuesta As Respuesta) As System.Data.DataSet
         ' The array order must stay aligned with the parameter list, because the arguments are
         ' matched by position, not by name.
@@ -258,7 +258,7 @@ Partial Public Class Core
     ''' ColEventos and ColEventosRes have identical signatures. Only the action, the method name
     ''' and the Invoke string tell them apart, so these three must change together.
     ''' </summary>
-    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://Digipro.servicios/WsUsuarios/WsUsuarios/ColEventos", RequestNamespace:="http://Digipro.servicios/WsUsuarios/WsUsuarios", ResponseNamespace:="http://Digipro.servicios/WsUsuarios/WsUsuarios", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://Syvirix.servicios/WsUsuarios/WsUsuarios/ColEventos", RequestNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", ResponseNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function ColEventos(ByRef ptTicket As IDTicket, ByRef pRespuesta As Respuesta) As System.Data.DataSet
         ' The array carries only ticket and response, in declaration order.
         Dim results() As Object = Me.Invoke("ColEventos", New Object() {ptTicket, pRespuesta})
@@ -301,7 +301,7 @@ Partial Public Class Core
     ''' Same shape as ColEventos. Changing only the action here would silently call the other
     ''' catalogue.
     ''' </summary>
-    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://Digipro.servicios/WsUsuarios/WsUsuarios/ColEventosRes", RequestNamespace:="http://Digipro.servicios/WsUsuarios/WsUsuarios", ResponseNamespace:="http://Digipro.servicios/WsUsuarios/WsUsuarios", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://Syvirix.servicios/WsUsuarios/WsUsuarios/ColEventosRes", RequestNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", ResponseNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function ColEventosRes(ByRef ptTicket As IDTicket, ByRef pRespuesta As Respuesta) As System.Data.DataSet
         ' The Invoke string must stay ColEventosRes for the base class to find this method's
         ' attributes.
@@ -343,7 +343,7 @@ Partial Public Class Core
     ''' <summary>
     ''' The event type is sent as a plain Integer; no range check happens here.
     ''' </summary>
-    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://Digipro.servicios/WsUsuarios/WsUsuarios/RegistraEventos", RequestNamespace:="http://Digipro.servicios/WsUsuarios/WsUsuarios", ResponseNamespace:="http://Digipro.servicios/WsUsuarios/WsUsuarios", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://Syvirix.servicios/WsUsuarios/WsUsuarios/RegistraEventos", RequestNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", ResponseNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function RegistraEventos(ByRef ptTicket As IDTicket, ByVal strDesc As String, ByVal enEventoLog As Integer) As Respuesta
         ' The argument order (ticket, description, event type) must match the parameter list.
         Dim results() As Object = Me.Invoke("RegistraEventos", New Object() {ptTicket, strDesc, enEventoLog})
@@ -388,7 +388,7 @@ Partial Public Class Core
     ''' This operation takes no ticket and returns no Respuesta, so the DataSet at index 0 is
     ''' the only result.
     ''' </summary>
-    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://Digipro.servicios/WsUsuarios/WsUsuarios/ObtenerMenu", RequestNamespace:="http://Digipro.servicios/WsUsuarios/WsUsuarios", ResponseNamespace:="http://Digipro.servicios/WsUsuarios/WsUsuarios", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://Syvirix.servicios/WsUsuarios/WsUsuarios/ObtenerMenu", RequestNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", ResponseNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function ObtenerMenu(ByVal UsrID As String, ByVal VersionAplicacionID As Integer, ByVal ProyectoID As Integer) As System.Data.DataSet
         ' The three arguments are matched by position, so UsrID must stay first.
         Dim results() As Object = Me.Invoke("ObtenerMenu", New Object() {UsrID, VersionAplicacionID, ProyectoID})
@@ -436,7 +436,7 @@ Partial Public Class Core
     ''' H1 is sent ahead of the user and application identifiers, so the order here fixes the
     ''' message layout.
     ''' </summary>
-    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://Digipro.servicios/WsUsuarios/WsUsuarios/ObtenerSubMenu", RequestNamespace:="http://Digipro.servicios/WsUsuarios/WsUsuarios", ResponseNamespace:="http://Digipro.servicios/WsUsuarios/WsUsuarios", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://Syvirix.servicios/WsUsuarios/WsUsuarios/ObtenerSubMenu", RequestNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", ResponseNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function ObtenerSubMenu(ByVal H1 As String, ByVal UsrID As String, ByVal VersionAplicacionID As Integer, ByVal ProyectoID As Integer) As System.Data.DataSet
         ' Only index 0 exists, because this operation has no ByRef parameters.
         Dim results() As Object = Me.Invoke("ObtenerSubMenu", New Object() {H1, UsrID, VersionAplicacionID, ProyectoID})
@@ -473,7 +473,7 @@ Partial Public Class Core
     ''' <summary>
     ''' Takes only a template ID: no ticket is sent and none comes back.
     ''' </summary>
-    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://Digipro.servicios/WsUsuarios/WsUsuarios/ObtenerTemplate", RequestNamespace:="http://Digipro.servicios/WsUsuarios/WsUsuarios", ResponseNamespace:="http://Digipro.servicios/WsUsuarios/WsUsuarios", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://Syvirix.servicios/WsUsuarios/WsUsuarios/ObtenerTemplate", RequestNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", ResponseNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function ObtenerTemplate(ByVal TemplateID As Integer) As System.Data.DataSet
         ' The single argument goes in a one-element array; the result is at index 0.
         Dim results() As Object = Me.Invoke("ObtenerTemplate", New Object() {TemplateID})
@@ -517,7 +517,7 @@ Partial Public Class Core
     ''' Needs both a template and a field ID, in that order. Like the template call, it sends no
     ''' ticket.
     ''' </summary>
-    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://Digipro.servicios/WsUsuarios/WsUsuarios/ObtenerElementosComboEst", RequestNamespace:="http://Digipro.servicios/WsUsuarios/WsUsuarios", ResponseNamespace:="http://Digipro.servicios/WsUsuarios/WsUsuarios", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://Syvirix.servicios/WsUsuarios/WsUsuarios/ObtenerElementosComboEst", RequestNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", ResponseNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function ObtenerElementosComboEst(ByVal TemplateID As Integer, ByVal FieldID As Integer) As System.Data.DataSet
         ' The result is at index 0; there are no ByRef values.
         Dim results() As Object = Me.Invoke("ObtenerElementosComboEst", New Object() {TemplateID, FieldID})

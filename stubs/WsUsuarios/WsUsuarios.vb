@@ -76,11 +76,15 @@ Public Module WsUsuarios
         response.Close()
     End Sub
 
-    ''' <summary>The Core method whose SOAP action is action.</summary>
+    ''' <summary>
+    ''' The Core method whose SOAP action is action. Like the service, the stand-in knows only
+    ''' the actions in its own namespace, the one that Core's binding names.
+    ''' </summary>
     Public Function Operation(ByVal action As String) As MethodInfo
+        Dim service As String = GetType(Core).GetCustomAttribute(Of System.Web.Services.WebServiceBindingAttribute)().Namespace
         For Each method As MethodInfo In GetType(Core).GetMethods()
             Dim soap As SoapDocumentMethodAttribute = method.GetCustomAttribute(Of SoapDocumentMethodAttribute)()
-            If soap IsNot Nothing AndAlso soap.Action = action Then Return method
+            If soap IsNot Nothing AndAlso soap.Action = action AndAlso action.StartsWith(service & "/") Then Return method
         Next
         Throw New ArgumentException("No operation has the SOAP action " & action)
     End Function
