@@ -1,9 +1,0 @@
-Imports System.Web.Services
-Imports System.Web.Services.Protocols
-Imports System.Xml.Serialization
-
-
-Partial Public Class Core
-    Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
-    
-End Class
