@@ -29,7 +29,7 @@ Partial Public Class Core
     ''' ByRef because the caller's values are replaced by the ones in the reply.
     ''' </summary>
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://Syvirix.servicios/WsUsuarios/WsUsuarios/ColIdentidadUsrResp", RequestNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", ResponseNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-    Public Function ColIdentidadUsrResp(ByRef ptTicket As ControldeGeneracion.WsUsr.IDTicket, ByVal pstrUsrID As String, ByRef pRespuesta As ControldeGeneracion.WsUsr.Respuesta) As System.Data.DataSet
+    Public Function ColIdentidadUsrResp(ByRef ptTicket As IDTicket, ByVal pstrUsrID As String, ByRef pRespuesta As Respuesta) As System.Data.DataSet
         ' Invoke looks up the SOAP metadata by the method name string, so the string must stay
         ' equal to this function's name, and the array must list the arguments in parameter
         ' order. The reply array holds the return value at index 0, then only the ByRef
@@ -38,8 +38,8 @@ Partial Public Class Core
         Dim results() As Object = Me.Invoke("ColIdentidadUsrResp", New Object() {ptTicket, pstrUsrID, pRespuesta})
         ' If Invoke throws, for example a SoapException for a server fault, these assignments
         ' never run. The caller then keeps the ticket and response it passed in.
-        ptTicket = CType(results(1),ControldeGeneracion.WsUsr.IDTicket)
-        pRespuesta = CType(results(2),ControldeGeneracion.WsUsr.Respuesta)
+        ptTicket = CType(results(1),IDTicket)
+        pRespuesta = CType(results(2),Respuesta)
         Return CType(results(0),System.Data.DataSet)
     End Function
     
@@ -90,12 +90,12 @@ Partial Public Class Core
     End Sub
     
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://Syvirix.servicios/WsUsuarios/WsUsuarios/ColUsuarios", RequestNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", ResponseNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-    Public Function ColUsuarios(ByRef ptTicket As ControldeGeneracion.WsUsr.IDTicket, ByRef pRespuesta As ControldeGeneracion.WsUsr.Respuesta) As System.Data.DataSet
+    Public Function ColUsuarios(ByRef ptTicket As IDTicket, ByRef pRespuesta As Respuesta) As System.Data.DataSet
         ' Only the ticket and response are sent. The reply is 0 = DataSet, 1 = ticket, 2 =
         ' response.
         Dim results() As Object = Me.Invoke("ColUsuarios", New Object() {ptTicket, pRespuesta})
-        ptTicket = CType(results(1),ControldeGeneracion.WsUsr.IDTicket)
-        pRespuesta = CType(results(2),ControldeGeneracion.WsUsr.Respuesta)
+        ptTicket = CType(results(1),IDTicket)
+        pRespuesta = CType(results(2),Respuesta)
         Return CType(results(0),System.Data.DataSet)
     End Function
     
@@ -132,11 +132,11 @@ Partial Public Class Core
     End Sub
     
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://Syvirix.servicios/WsUsuarios/WsUsuarios/ColPerfilesUsr", RequestNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", ResponseNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-    Public Function ColPerfilesUsr(ByRef ptTicket As ControldeGeneracion.WsUsr.IDTicket, ByVal pstrUsrID As String, ByRef pRespuesta As ControldeGeneracion.WsUsr.Respuesta) As System.Data.DataSet
+    Public Function ColPerfilesUsr(ByRef ptTicket As IDTicket, ByVal pstrUsrID As String, ByRef pRespuesta As Respuesta) As System.Data.DataSet
         ' pstrUsrID is ByVal, so the reply holds only 0 = DataSet, 1 = ticket, 2 = response.
         Dim results() As Object = Me.Invoke("ColPerfilesUsr", New Object() {ptTicket, pstrUsrID, pRespuesta})
-        ptTicket = CType(results(1),ControldeGeneracion.WsUsr.IDTicket)
-        pRespuesta = CType(results(2),ControldeGeneracion.WsUsr.Respuesta)
+        ptTicket = CType(results(1),IDTicket)
+        pRespuesta = CType(results(2),Respuesta)
         Return CType(results(0),System.Data.DataSet)
     End Function
     
@@ -170,11 +170,11 @@ Partial Public Class Core
     End Sub
     
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://Syvirix.servicios/WsUsuarios/WsUsuarios/ColPerfilesUsrPropio", RequestNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", ResponseNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-    Public Function ColPerfilesUsrPropio(ByRef ptTicket As ControldeGeneracion.WsUsr.IDTicket, ByVal pstrUsrID As String, ByRef pRespuesta As ControldeGeneracion.WsUsr.Respuesta) As System.Data.DataSet
+    Public Function ColPerfilesUsrPropio(ByRef ptTicket As IDTicket, ByVal pstrUsrID As String, ByRef pRespuesta As Respuesta) As System.Data.DataSet
         ' The layout matches ColPerfilesUsr: the user ID is sent but not returned.
         Dim results() As Object = Me.Invoke("ColPerfilesUsrPropio", New Object() {ptTicket, pstrUsrID, pRespuesta})
-        ptTicket = CType(results(1),ControldeGeneracion.WsUsr.IDTicket)
-        pRespuesta = CType(results(2),ControldeGeneracion.WsUsr.Respuesta)
+        ptTicket = CType(results(1),IDTicket)
+        pRespuesta = CType(results(2),Respuesta)
         Return CType(results(0),System.Data.DataSet)
     End Function
     
@@ -208,12 +208,12 @@ Partial Public Class Core
     End Sub
     
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://Syvirix.servicios/WsUsuarios/WsUsuarios/ColUsuariosAdministrar", RequestNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", ResponseNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-    Public Function ColUsuariosAdministrar(ByRef ptTicket As ControldeGeneracion.WsUsr.IDTicket, ByRef pRespuesta As ControldeGeneracion.WsUsr.Respuesta) As System.Data.DataSet
+    Public Function ColUsuariosAdministrar(ByRef ptTicket As IDTicket, ByRef pRespuesta As Respuesta) As System.Data.DataSet
         ' The reply is 0 = DataSet, 1 = ticket, 2 = response. The operation name string must
         ' keep its exact spelling to match this function.
         Dim results() As Object = Me.Invoke("ColUsuariosAdministrar", New Object() {ptTicket, pRespuesta})
-        ptTicket = CType(results(1),ControldeGeneracion.WsUsr.IDTicket)
-        pRespuesta = CType(results(2),ControldeGeneracion.WsUsr.Respuesta)
+        ptTicket = CType(results(1),IDTicket)
+        pRespuesta = CType(results(2),Respuesta)
         Return CType(results(0),System.Data.DataSet)
     End Function
     
@@ -247,10 +247,10 @@ Partial Public Class Core
     End Sub
     
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://Syvirix.servicios/WsUsuarios/WsUsuarios/ColUsuariosAdministrartodo", RequestNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", ResponseNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-    Public Function ColUsuariosAdministrartodo(ByRef ptTicket As ControldeGeneracion.WsUsr.IDTicket, ByRef pRespuesta As ControldeGeneracion.WsUsr.Respuesta) As System.Data.DataSet
+    Public Function ColUsuariosAdministrartodo(ByRef ptTicket As IDTicket, ByRef pRespuesta As Respuesta) As System.Data.DataSet
         Dim results() As Object = Me.Invoke("ColUsuariosAdministrartodo", New Object() {ptTicket, pRespuesta})
-        ptTicket = CType(results(1),ControldeGeneracion.WsUsr.IDTicket)
-        pRespuesta = CType(results(2),ControldeGeneracion.WsUsr.Respuesta)
+        ptTicket = CType(results(1),IDTicket)
+        pRespuesta = CType(results(2),Respuesta)
         Return CType(results(0),System.Data.DataSet)
     End Function
     
@@ -284,14 +284,14 @@ Partial Public Class Core
     End Sub
     
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://Syvirix.servicios/WsUsuarios/WsUsuarios/ABC_IdentidadUsr", RequestNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", ResponseNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-    Public Function ABC_IdentidadUsr(ByRef ptTicket As ControldeGeneracion.WsUsr.IDTicket, ByRef pIdentidadUsr As ControldeGeneracion.WsUsr.IdentidadUsr, ByVal poperABC As ControldeGeneracion.WsUsr.OperacionesABC, ByRef pRespuesta As ControldeGeneracion.WsUsr.Respuesta, ByVal sDescripcion As String) As Integer
+    Public Function ABC_IdentidadUsr(ByRef ptTicket As IDTicket, ByRef pIdentidadUsr As IdentidadUsr, ByVal poperABC As OperacionesABC, ByRef pRespuesta As Respuesta, ByVal sDescripcion As String) As Integer
         ' The request carries five values but the reply carries only four: 0 = Integer result,
         ' 1 = ticket, 2 = identity, 3 = response. poperABC and sDescripcion are ByVal and are
         ' not returned, which is why the response sits at index 3 here.
         Dim results() As Object = Me.Invoke("ABC_IdentidadUsr", New Object() {ptTicket, pIdentidadUsr, poperABC, pRespuesta, sDescripcion})
-        ptTicket = CType(results(1),ControldeGeneracion.WsUsr.IDTicket)
-        pIdentidadUsr = CType(results(2),ControldeGeneracion.WsUsr.IdentidadUsr)
-        pRespuesta = CType(results(3),ControldeGeneracion.WsUsr.Respuesta)
+        ptTicket = CType(results(1),IDTicket)
+        pIdentidadUsr = CType(results(2),IdentidadUsr)
+        pRespuesta = CType(results(3),Respuesta)
         Return CType(results(0),Integer)
     End Function
     
@@ -335,13 +335,13 @@ Partial Public Class Core
     End Sub
     
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://Syvirix.servicios/WsUsuarios/WsUsuarios/ColGrupoAdmin", RequestNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", ResponseNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-    Public Function ColGrupoAdmin(ByRef ptTicket As ControldeGeneracion.WsUsr.IDTicket, ByRef aGupoAdminID As Integer, ByRef pRespuesta As ControldeGeneracion.WsUsr.Respuesta) As System.Data.DataSet
+    Public Function ColGrupoAdmin(ByRef ptTicket As IDTicket, ByRef aGupoAdminID As Integer, ByRef pRespuesta As Respuesta) As System.Data.DataSet
         ' aGupoAdminID is ByRef, so the reply carries it at index 2 and the response moves to
         ' index 3. The caller's variable is overwritten with whatever value comes back.
         Dim results() As Object = Me.Invoke("ColGrupoAdmin", New Object() {ptTicket, aGupoAdminID, pRespuesta})
-        ptTicket = CType(results(1),ControldeGeneracion.WsUsr.IDTicket)
+        ptTicket = CType(results(1),IDTicket)
         aGupoAdminID = CType(results(2),Integer)
-        pRespuesta = CType(results(3),ControldeGeneracion.WsUsr.Respuesta)
+        pRespuesta = CType(results(3),Respuesta)
         Return CType(results(0),System.Data.DataSet)
     End Function
     
@@ -381,13 +381,13 @@ Partial Public Class Core
     End Sub
     
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://Syvirix.servicios/WsUsuarios/WsUsuarios/ColGrupoAdminHijos", RequestNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", ResponseNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-    Public Function ColGrupoAdminHijos(ByRef ptTicket As ControldeGeneracion.WsUsr.IDTicket, ByRef aGupoAdminID As Integer, ByRef pRespuesta As ControldeGeneracion.WsUsr.Respuesta) As System.Data.DataSet
+    Public Function ColGrupoAdminHijos(ByRef ptTicket As IDTicket, ByRef aGupoAdminID As Integer, ByRef pRespuesta As Respuesta) As System.Data.DataSet
         ' The layout matches ColGrupoAdmin: 0 = DataSet, 1 = ticket, 2 = group ID, 3 =
         ' response.
         Dim results() As Object = Me.Invoke("ColGrupoAdminHijos", New Object() {ptTicket, aGupoAdminID, pRespuesta})
-        ptTicket = CType(results(1),ControldeGeneracion.WsUsr.IDTicket)
+        ptTicket = CType(results(1),IDTicket)
         aGupoAdminID = CType(results(2),Integer)
-        pRespuesta = CType(results(3),ControldeGeneracion.WsUsr.Respuesta)
+        pRespuesta = CType(results(3),Respuesta)
         Return CType(results(0),System.Data.DataSet)
     End Function
     
@@ -425,13 +425,13 @@ Partial Public Class Core
     End Sub
     
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://Syvirix.servicios/WsUsuarios/WsUsuarios/ColGrupoAdminSoloHijos", RequestNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", ResponseNamespace:="http://Syvirix.servicios/WsUsuarios/WsUsuarios", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-    Public Function ColGrupoAdminSoloHijos(ByRef ptTicket As ControldeGeneracion.WsUsr.IDTicket, ByRef aGupoAdminID As Integer, ByVal pParentID As Integer, ByRef pRespuesta As ControldeGeneracion.WsUsr.Respuesta) As System.Data.DataSet
+    Public Function ColGrupoAdminSoloHijos(ByRef ptTicket As IDTicket, ByRef aGupoAdminID As Integer, ByVal pParentID As Integer, ByRef pRespuesta As Respuesta) As System.Data.DataSet
         ' pParentID is sent as the third value but is ByVal, so the reply order stays 0 =
         ' DataSet, 1 = ticket, 2 = group ID, 3 = response.
         Dim results() As Object = Me.Invoke("ColGrupoAdminSoloHijos", New Object() {ptTicket, aGupoAdminID, pParentID, pRespuesta})
-        ptTicket = CType(results(1),ControldeGeneracion.WsUsr.IDTicket)
+        ptTicket = CType(results(1),IDTicket)
         aGupoAdminID = CType(results(2),Integer)
-        pRespuesta = CType(results(3),ControldeGeneracion.WsUsr.Respuesta)
+        pRespuesta = CType(results(3),Respuesta)
         Return CType(results(0),System.Data.DataSet)
     End Function
     
