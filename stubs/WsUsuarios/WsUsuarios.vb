@@ -82,10 +82,12 @@ Public Module WsUsuarios
     ''' </summary>
     Public Function Operation(ByVal action As String) As MethodInfo
         Dim service As String = GetType(Core).GetCustomAttribute(Of System.Web.Services.WebServiceBindingAttribute)().Namespace
-        For Each method As MethodInfo In GetType(Core).GetMethods()
-            Dim soap As SoapDocumentMethodAttribute = method.GetCustomAttribute(Of SoapDocumentMethodAttribute)()
-            If soap IsNot Nothing AndAlso soap.Action = action AndAlso action.StartsWith(service & "/") Then Return method
-        Next
+        If action.StartsWith(service & "/") Then
+            For Each method As MethodInfo In GetType(Core).GetMethods()
+                Dim soap As SoapDocumentMethodAttribute = method.GetCustomAttribute(Of SoapDocumentMethodAttribute)()
+                If soap IsNot Nothing AndAlso soap.Action = action Then Return method
+            Next
+        End If
         Throw New ArgumentException("No operation has the SOAP action " & action)
     End Function
 
